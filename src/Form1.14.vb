@@ -121,7 +121,7 @@ Partial Public Class Form1
     ''' The steps run in this order: copy the entered puzzle into the question table, rebuild the
     ''' analysis, fill the add table, and only then show guidance.
     ''' </summary>
-    Private Sub Button02_Click(sender As Object, e As EventArgs)
+    Private Sub Button02_Click(sender As Object, e As EventArgs) Handles cmd02Start.Click
         ButtonColorReset()
         cmd02Start.BackColor = Color.Violet
         StartView()
@@ -152,7 +152,7 @@ Partial Public Class Form1
         Next
         TBAnstoQI() : QItoDTAna()
     End Sub
-    Private Sub Button03_Click(sender As Object, e As EventArgs)
+    Private Sub Button03_Click(sender As Object, e As EventArgs) Handles cmd03ReStart.Click
         ButtonColorReset()
         QVtoQin()
         ' The second reset clears any button colours changed while QVtoQin ran, so only RESTART

@@ -36,7 +36,7 @@ Partial Public Class Form1
         Me.cmd05Japanese.BackColor = Color.Violet
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd10End.Click
         Me.Close()
         Application.Exit()
     End Sub

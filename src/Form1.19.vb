@@ -240,10 +240,9 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' With no Handles clause, this runs only if it is attached to txtDataN.TextChanged with
-    ''' AddHandler.
+    ''' Runs whenever the text of txtDataN changes.
     ''' </summary>
-    Private Sub txtDataN_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtDataN_TextChanged(sender As Object, e As EventArgs) Handles txtDataN.TextChanged
         ' Val reads only the leading number and ignores trailing text, so "12abc" counts as 12 and
         ' text with no leading number counts as 0 and is kept. Any value of 80 or more is cleared,
         ' including 79.5 rounded up by nothing: 79.5 stays, while "1e3" reads as 1000 and is
