@@ -71,6 +71,7 @@ Partial Public Class Form1
 
             u = 0
             For j = 1 To 9    'jはセット$と確認
+                RtNum = 0
                 For l = 1 To 9
                     u = 0
                     ' Rnd returns a value from 0 up to but not including 1, so 1 + Int(9 * Rnd())
@@ -79,7 +80,7 @@ Partial Public Class Form1
                     tateY1 = 1 + Int(9 * Rnd())
                     If QI(yokoX1, tateY1) <> 0 Then u = 1
                     For i = 1 To 9
-                        If i <> yokoX1 Then If QI(i, tateY1) = QI(yokoX1, tateY1) Then u = 1
+                        If i <> yokoX1 Then If QI(i, tateY1) = j Then u = 1
                     Next
                     For i = 1 To 9
                         If i <> tateY1 Then If QI(yokoX1, i) = j Then u = 1
@@ -88,6 +89,10 @@ Partial Public Class Form1
                     ' Lowering l means a rejected draw does not count, so only accepted placements
                     ' advance toward nine copies of j.
                     If u = 1 Then l = l - 1
+                    ' Rejected draws of one digit are bounded, so a digit no free cell can take is
+                    ' left and the attempt goes on.
+                    If u = 1 Then RtNum = RtNum + 1
+                    If RtNum > 1000 Then Exit For
                 Next
             Next
 
@@ -106,7 +111,6 @@ Partial Public Class Form1
             QItoTBAns()
             StartView()
 
-            ProgressBar1.Maximum = 99
 
             ' At most 99 passes; each pass recalculates DTAna once and then places every cell it
             ' finds.
