@@ -9,6 +9,8 @@ Partial Public Class Form1
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
         Dim i, j, n As Integer
         Dim cQA, cAD, cQ, cA As Integer
+        Dim digit As New Font(Font.FontFamily, 16)
+        Dim small As New Font(Font.FontFamily, 7)
         cQA = (lblQATx11y03.Left - lblQATx00y03.Left) \ 3
         cAD = (lblADTx11y03.Left - lblADTx00y03.Left) \ 3
         cQ = (lblQTx11y03.Left - lblQTx00y03.Left) \ 3
@@ -30,7 +32,7 @@ Partial Public Class Form1
                 TBQue(i, j) = New TextBox()
                 TBQue(i, j).SetBounds(lblQTx00y03.Left + 2 + (i - 1) * cQ, lblQTx03y00.Top + 2 + (j - 1) * cQ, cQ - 3, cQ - 3)
                 For Each tb As TextBox In New TextBox() {TBAns(i, j), TBAdd(i, j), TBQue(i, j)}
-                    tb.Font = New Font(Font.FontFamily, 16)
+                    tb.Font = digit
                     tb.TextAlign = HorizontalAlignment.Center
                     Controls.Add(tb)
                 Next
@@ -38,7 +40,7 @@ Partial Public Class Form1
                     ' Each cell holds nine small labels, n placed 3 by 3: 1 2 3 / 4 5 6 / 7 8 9.
                     TBAna(i, j, n) = New Label()
                     TBAna(i, j, n).SetBounds(lblATx00y09.Left + 2 + (i - 1) * cA + ((n - 1) Mod 3) * (cA \ 3), lblATx09y00.Top + 2 + (j - 1) * cA + ((n - 1) \ 3) * (cA \ 3), cA \ 3, cA \ 3)
-                    TBAna(i, j, n).Font = New Font(Font.FontFamily, 7)
+                    TBAna(i, j, n).Font = small
                     TBAna(i, j, n).TextAlign = ContentAlignment.MiddleCenter
                     Controls.Add(TBAna(i, j, n))
                 Next
