@@ -182,7 +182,7 @@ Public Class JobTests
                 f.cmd16Add.PerformClick()
                 Assert.Equal("9", Ans(f)(9, 1).Text)
                 Assert.Equal("4", Ans(f)(1, 5).Text)
-                Assert.Equal(11, Givens(Read(Ans(f))) + 1)
+                Assert.Equal(10, Givens(Read(Ans(f))))
             End Sub)
     End Sub
 
