@@ -111,7 +111,6 @@ Partial Public Class Form1
             QItoTBAns()
             StartView()
 
-
             ' At most 99 passes; each pass recalculates DTAna once and then places every cell it
             ' finds.
             For j = 1 To 99
