@@ -353,7 +353,7 @@ Partial Public Class Form1
                 Next
             Next
             If mcheck = 0 Then
-                ProgressBar1.Value = PNo
+                ProgressBar1.Value = Math.Min(PNo, ProgressBar1.Maximum)
             End If
             If mcheck = 0 Then Exit For
         Next

@@ -273,12 +273,16 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Sub MakeQuestionM04_ReturnsAQuestionWithNoRepeat()
+    Sub MakeQuestionM04_ReturnsAQuestionWithNoRepeat_AlsoAfterMoreThan99Attempts()
         Run(Sub(f)
+                ' With VB's generator seeded at 150, M04 succeeds at its 108th attempt.
+                Rnd(-1)
+                Randomize(150)
                 f.cmd23MakeQuestionM04.PerformClick()
                 Dim g = Read(Ans(f))
                 Assert.InRange(Givens(g), 1, 81)
                 Assert.False(Repeats(g))
+                Assert.Equal(f.ProgressBar1.Maximum, f.ProgressBar1.Value)
             End Sub)
     End Sub
 End Class
