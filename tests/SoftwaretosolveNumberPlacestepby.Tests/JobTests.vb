@@ -250,8 +250,11 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Sub MakeQuestionM01_ReturnsAQuestionWithNoRepeatInARowOrColumn()
+    Sub MakeQuestionM01_ReturnsAQuestionWithNoRepeatInARowOrColumn_AlsoWhenAll100AttemptsRun()
         Run(Sub(f)
+                ' With VB's generator seeded at 11, M01's first click runs all 100 attempts.
+                Rnd(-1)
+                Randomize(11)
                 For attempt = 1 To 3
                     f.cmd21MakeQuestionM01.PerformClick()
                     Dim g = Read(Ans(f))
