@@ -97,7 +97,7 @@ Partial Public Class Form1
         Me.cmd12Yoko.BackColor = Color.Violet
         TBAnstoQI()
         QItoDTAna()
-        Dim N1, N2, N3, N4, N5, N6, N7, N8, N9, N10, N11, N12, N13 As Integer
+        Dim N1, N2, N3, N4, N6, N7, N8, N9, N10, N11, N12 As Integer
 
         'DTAdd 配列のクリア
         For N1 = 1 To 9
@@ -195,7 +195,7 @@ Partial Public Class Form1
         Me.cmd13Tate.BackColor = Color.Violet
         TBAnstoQI()
         QItoDTAna()
-        Dim N1, N2, N3, N4, N5, N6, N7, N8, N9, N10, N11, N12, N13 As Integer
+        Dim N1, N2, N3, N4, N6, N7, N8, N9, N10, N11, N12 As Integer
 
         'DTAdd 配列のクリア
         For N1 = 1 To 9
@@ -401,7 +401,7 @@ Partial Public Class Form1
         Me.cmd15Total.BackColor = Color.Violet
         TBAnstoQI()
         QItoDTAna()
-        Dim N1, N2, N3, N4, N5, N6, N7, N8, N9, N10, N11, N12, N13, N14, N15, N16, N17, N18, N19 As Integer
+        Dim N1, N2, N3, N4, N5, N6, N7, N8, N9, N10, N11, N12, N13, N14, N15, N16, N18 As Integer
 
         'DTAdd 配列のクリア
         For N1 = 1 To 9

@@ -19,7 +19,6 @@ Partial Public Class Form1
         Dim c As Integer
         Dim d As Integer
         Dim f As Integer
-        Dim g As Integer
         Dim h As Integer
         Dim j As Integer
         Dim k As Object
@@ -29,17 +28,9 @@ Partial Public Class Form1
         Dim n As Integer
         Dim o As Integer
         Dim p As Integer
-        Dim q As Integer
-        Dim r As Integer
         Dim s As Integer
-        Dim t As Integer
-        Dim u As Integer
         Dim v As Integer
         Dim w As Integer
-        Dim z As Object
-        Dim aa As Object
-        Dim ba As Integer
-        Dim ca As Integer
 
         ProgressBar1.Minimum = 0
         ProgressBar1.Maximum = 81

@@ -6,7 +6,6 @@ Partial Public Class Form1
         ' Builds a question in QI by trial. Each pass picks a random cell and digit, runs the
         ' checks below, and undoes the digit if any check sets flag_backtrack.
         Dim i, j As Integer
-        Dim QGtemp(9, 9) As Integer
         Dim intTemp(9, 9) As Integer
 
         ButtonColorReset()
@@ -22,7 +21,6 @@ Partial Public Class Form1
 
         Dim numloop2 As Integer
         Dim number_done As Integer
-        Dim save_changedcolor As System.Drawing.Color
         Dim r1, c1, r2, c2 As Integer
         Dim test_r_qp As Integer
         Dim test_c_qp As Integer

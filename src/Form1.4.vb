@@ -1,8 +1,3 @@
-Imports System
-Imports System.Runtime.InteropServices.Marshal
-Imports System.Math
-Imports System.Windows.Forms
-Imports System.Drawing
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
@@ -36,23 +31,17 @@ Partial Public Class Form1
 
         ProgressBar1.Maximum = 100
 
-        Dim h As Integer
         Dim i As Integer
         Dim j As Integer
 
         Dim u As Integer
-        Dim k As Integer
         Dim ansTate As Integer
         Dim ansYoko As Integer
         Dim k1 As Integer
         Dim k2 As Integer
         Dim k3 As Integer
         Dim k4 As Integer
-        Dim k5 As Integer
-        Dim k6, k7, k8 As Integer
-
-        Dim NumCount As Integer
-        Dim NumCellLast As Integer
+        Dim k6 As Integer
 
         Dim tateY1, tateY2, yokoX1, yokoX2 As Integer
         Dim RtNum As Integer
@@ -240,11 +229,10 @@ Partial Public Class Form1
         Dim cnt3, cnt4, cnt5, cnt6, cnt7, cnt8 As Integer
         Dim NDN(9, 9) As Integer
         Dim cnt9 As Integer
-        Dim k As Integer
 
         Dim c01 As Integer
         Dim c02 As Integer
-        Dim c03, c04, c05, c06 As Integer
+        Dim c03, c04 As Integer
         Dim c07, c08 As Integer
         Dim NumCellMin As Integer
 
@@ -352,7 +340,6 @@ Partial Public Class Form1
 
     Private Sub Button01_Click(sender As Object, e As EventArgs) Handles cmd01Reidai.Click
         Dim i, j As Integer
-        Dim cnt13 As Integer
         Dim cnt14 As Integer
         Dim RndMe As Random
 
