@@ -139,15 +139,14 @@ Partial Public Class Form1
     ''' restores on restart.
     ''' </summary>
     Public Sub StartView()
-        Dim c As Integer
-        For c = 1 To 9 Step 1
-            Dim num As Integer
-            For num = 1 To 9 Step 1
+        Dim i, j As Integer
+        For i = 1 To 9
+            For j = 1 To 9
                 ' The colour is fixed per box at this moment. Boxes that are empty now turn red
                 ' and keep that colour, so digits the user types into them later show red, while
                 ' clues given at start stay dark slate gray.
-                If (TBAns(c, num).Text = "") Then TBAns(c, num).ForeColor = Color.Red Else TBAns(c, num).ForeColor = Color.DarkSlateGray
-                TBQue(c, num).Text = TBAns(c, num).Text
+                If TBAns(i, j).Text = "" Then TBAns(i, j).ForeColor = Color.Red Else TBAns(i, j).ForeColor = Color.DarkSlateGray
+                TBQue(i, j).Text = TBAns(i, j).Text
             Next
         Next
         TBAnstoQI() : QItoDTAna()
@@ -165,14 +164,13 @@ Partial Public Class Form1
     ''' start, and then repeats the start steps.
     ''' </summary>
     Public Sub QVtoQin()
-        Dim c As Integer
-        For c = 1 To 9 Step 1
-            Dim num As Integer
-            For num = 1 To 9 Step 1
-                TBAns(c, num).Text = TBQue(c, num).Text
+        Dim i, j As Integer
+        For i = 1 To 9
+            For j = 1 To 9
+                TBAns(i, j).Text = TBQue(i, j).Text
                 ' The colours follow the same rule as in StartView: boxes empty in the snapshot
                 ' are red again, ready for new entries.
-                If (TBAns(c, num).Text = "") Then TBAns(c, num).ForeColor = Color.Red Else TBAns(c, num).ForeColor = Color.DarkSlateGray
+                If TBAns(i, j).Text = "" Then TBAns(i, j).ForeColor = Color.Red Else TBAns(i, j).ForeColor = Color.DarkSlateGray
             Next
         Next
         ' StartView copies TBAns into TBQue, but after the loop above the two are equal, so the

@@ -21,8 +21,8 @@ Partial Public Class Form1
         Dim f As Integer
         Dim h As Integer
         Dim j As Integer
-        Dim k As Object
-        Dim i As Object
+        Dim k As Integer
+        Dim i As Integer
         Dim l As Integer
         Dim m As Integer
         Dim n As Integer

@@ -29,10 +29,10 @@ Partial Public Class Form1
             Dim basho As Integer
             Dim remmember As Integer
             ' The shift is 0..8 and relabels every digit of the base pattern at once.
-            Nseep = CInt(Int(9 * Rnd()))
+            Nseep = Int(9 * Rnd())
             ' Int(0.5 + Rnd()) is 0 or 1 with even odds. It chooses between the row-based
             ' layout and the column-based layout.
-            remo = CInt(Int(0.5 + Rnd()))
+            remo = Int(0.5 + Rnd())
             h = 1
             Do Until h > 9
                 i = 1
@@ -196,9 +196,9 @@ Partial Public Class Form1
             ' The upper bound is evaluated once, so it is fixed between 27 and 35. A
             ' successful blank steps h back, leaving the count unchanged, so only picks that
             ' land on an already blank cell advance the loop.
-            For h = 1 To CInt(27 + Int(9 * Rnd()))
-                p = CInt(1 + Int(9 * Rnd()))
-                q = CInt(1 + Int(9 * Rnd()))
+            For h = 1 To 27 + Int(9 * Rnd())
+                p = 1 + Int(9 * Rnd())
+                q = 1 + Int(9 * Rnd())
                 If QI(p, q) <> 0 Then
                     QI(p, q) = 0
                     h = h - 1
@@ -219,10 +219,10 @@ Partial Public Class Form1
                     For i = 1 To 9
                         ' Rows d..c and columns g..f bound the 3x3 box of the cell. For
                         ' example, h=5 gives d=4 and c=6.
-                        d = 1 + 3 * CInt(Int((h - 1) / 3))
-                        c = 3 + 3 * CInt(Int((h - 1) / 3))
-                        g = 1 + 3 * CInt(Int((i - 1) / 3))
-                        f = 3 + 3 * CInt(Int((i - 1) / 3))
+                        d = 1 + 3 * Int((h - 1) / 3)
+                        c = 3 + 3 * Int((h - 1) / 3)
+                        g = 1 + 3 * Int((i - 1) / 3)
+                        f = 3 + 3 * Int((i - 1) / 3)
                         ' All five slots are cleared so that nothing found in an earlier pass
                         ' carries over.
                         For t = 1 To 5
