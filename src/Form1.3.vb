@@ -352,7 +352,7 @@ Partial Public Class Form1
             TimeCOUNT = TimeCOUNT + 1
             ' TimeCOUNT counts every attempt, kept or undone. After 1001 attempts the bar is set
             ' full and the loop stops, so the question can then hold fewer than 81 digits.
-            If TimeCOUNT > 1000 Then ProgressBar1.Value = 81
+            If TimeCOUNT > 1000 Then ProgressBar1.Value = ProgressBar1.Maximum
             If TimeCOUNT > 1000 Then Call QItoTBAns()
             If TimeCOUNT > 1000 Then Exit For
         Next numloop2

@@ -310,13 +310,13 @@ Partial Public Class Form1
             ' A rejected draw does not advance cnt1, so cnt1 counts accepted givens and never
             ' passes 81.
             If cnt5 > 0 Then cnt1 = cnt1 - 1
-            If cnt6 >= NumCellMin Then ProgressBar1.Value = 81
+            If cnt6 >= NumCellMin Then ProgressBar1.Value = ProgressBar1.Maximum
             ' Setting cnt1 to 81 makes the Next leave the loop once NumCellMin givens are placed.
             If cnt6 >= NumCellMin Then cnt1 = 81
             ' cnt7 counts every draw. After 256 draws the loop ends even if fewer than NumCellMin
             ' givens were placed.
             cnt7 = cnt7 + 1
-            If cnt7 > 256 Then ProgressBar1.Value = 81
+            If cnt7 > 256 Then ProgressBar1.Value = ProgressBar1.Maximum
             If cnt7 > 256 Then cnt1 = 81
         Next
 
