@@ -2,77 +2,77 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Public Sub Shiji()
-        Dim rowEnd, rowStart, colEnd, colStart As Integer
+        Dim xEnd, xStart, yEnd, yStart As Integer
         Dim dupAddFlag, blockedCount As Integer
         Dim noValueFlag As Integer = 0
-        Dim dupQIFlag, row, qRow, col, qCol, num, filledCount, scanRow, dupAddRow1 As Integer
-        Dim noValueRow As Integer = 0
-        Dim dupQIRow1, dupAddRow2, dupQIRow2, scanCol, dupAddCol1 As Integer
-        Dim noValueCol As Integer = 0
-        Dim dupQICol1, dupAddCol2 As Integer
-        Dim dupQICol2 As Integer
+        Dim dupQIFlag, x, qX, y, qY, num, filledCount, scanX, dupAddX1 As Integer
+        Dim noValueX As Integer = 0
+        Dim dupQIX1, dupAddX2, dupQIX2, scanY, dupAddY1 As Integer
+        Dim noValueY As Integer = 0
+        Dim dupQIY1, dupAddY2 As Integer
+        Dim dupQIY2 As Integer
 
-        For row = 1 To 9
-            For col = 1 To 9
+        For x = 1 To 9
+            For y = 1 To 9
                 blockedCount = 0
                 For num = 1 To 9
                     ' A blank question cell whose nine DTAna entries are all nonzero has no value
                     ' left. A given cell is never counted, because QI is not 0.
-                    If QI(row, col) = 0 And DTAna(row, col, num) > 0 Then blockedCount = blockedCount + 1
+                    If QI(x, y) = 0 And DTAna(x, y, num) > 0 Then blockedCount = blockedCount + 1
                 Next
                 If blockedCount = 9 Then
                     ' The scan keeps going, so when several cells have no value, the last one in
-                    ' row-major order is reported.
+                    ' scan order is reported.
                     noValueFlag = 1
-                    noValueRow = row
-                    noValueCol = col
+                    noValueX = x
+                    noValueY = y
                 End If
             Next
         Next
 
         dupQIFlag = 0
-        dupQIRow1 = 0
-        dupQICol1 = 0
-        dupQIRow2 = 0
-        dupQICol2 = 0
-        For qRow = 1 To 9
-            For qCol = 1 To 9
-                ' Box bounds for a 1-based index: Int floors the quotient, so qRow 5 gives (5-1)/3
-                ' = 1.33, then 1, so rows 4 to 6.
-                rowStart = 1 + 3 * Int((qRow - 1) / 3)
-                rowEnd = 3 + 3 * Int((qRow - 1) / 3)
-                colStart = 1 + 3 * Int((qCol - 1) / 3)
-                colEnd = 3 + 3 * Int((qCol - 1) / 3)
-                For scanRow = 1 To 9
+        dupQIX1 = 0
+        dupQIY1 = 0
+        dupQIX2 = 0
+        dupQIY2 = 0
+        For qX = 1 To 9
+            For qY = 1 To 9
+                ' Box bounds for a 1-based index: Int floors the quotient, so qX 5 gives (5-1)/3
+                ' = 1.33, then 1, so x 4 to 6.
+                xStart = 1 + 3 * Int((qX - 1) / 3)
+                xEnd = 3 + 3 * Int((qX - 1) / 3)
+                yStart = 1 + 3 * Int((qY - 1) / 3)
+                yEnd = 3 + 3 * Int((qY - 1) / 3)
+                For scanX = 1 To 9
                     ' Every clashing pair is found twice, once from each cell. The pair reported
                     ' is the last one the scan reaches.
-                    If Not (scanRow = qRow) And QI(scanRow, qCol) = QI(qRow, qCol) And Not (QI(qRow, qCol) = 0) And Not (QI(scanRow, qCol) = 0) Then
+                    If Not (scanX = qX) And QI(scanX, qY) = QI(qX, qY) And Not (QI(qX, qY) = 0) And Not (QI(scanX, qY) = 0) Then
                         dupQIFlag = 1
-                        dupQIRow1 = qRow
-                        dupQICol1 = qCol
-                        dupQIRow2 = scanRow
-                        dupQICol2 = qCol
+                        dupQIX1 = qX
+                        dupQIY1 = qY
+                        dupQIX2 = scanX
+                        dupQIY2 = qY
                     End If
                 Next
-                For scanCol = 1 To 9
-                    If Not (scanCol = qCol) And QI(qRow, scanCol) = QI(qRow, qCol) And Not (QI(qRow, qCol) = 0) And Not (QI(qRow, scanCol) = 0) Then
+                For scanY = 1 To 9
+                    If Not (scanY = qY) And QI(qX, scanY) = QI(qX, qY) And Not (QI(qX, qY) = 0) And Not (QI(qX, scanY) = 0) Then
                         dupQIFlag = 1
-                        dupQIRow1 = qRow
-                        dupQICol1 = qCol
-                        dupQIRow2 = qRow
-                        dupQICol2 = scanCol
+                        dupQIX1 = qX
+                        dupQIY1 = qY
+                        dupQIX2 = qX
+                        dupQIY2 = scanY
                     End If
                 Next
-                For scanRow = 1 To 9
-                    For scanCol = 1 To 9
-                        If scanRow = qRow And scanCol = qCol Then
+                For scanX = 1 To 9
+                    For scanY = 1 To 9
+                        If scanX = qX And scanY = qY Then
                         Else
-                            If scanRow >= rowStart And scanRow <= rowEnd And scanCol >= colStart And scanCol <= colEnd And QI(scanRow, scanCol) = QI(qRow, qCol) And Not (QI(qRow, qCol) = 0) And Not (QI(scanRow, scanCol) = 0) Then
+                            If scanX >= xStart And scanX <= xEnd And scanY >= yStart And scanY <= yEnd And QI(scanX, scanY) = QI(qX, qY) And Not (QI(qX, qY) = 0) And Not (QI(scanX, scanY) = 0) Then
                                 dupQIFlag = 1
-                                dupQIRow1 = qRow
-                                dupQICol1 = qCol
-                                dupQIRow2 = scanRow
-                                dupQICol2 = scanCol
+                                dupQIX1 = qX
+                                dupQIY1 = qY
+                                dupQIX2 = scanX
+                                dupQIY2 = scanY
                             End If
                         End If
                     Next
@@ -80,75 +80,75 @@ Partial Public Class Form1
             Next
         Next
 
-        For row = 1 To 9
-            For col = 1 To 9
+        For x = 1 To 9
+            For y = 1 To 9
                 ' Text of two or more characters counts as no entry. Val turns a single non-digit
                 ' character into 0, so it is ignored as well.
-                If TBAdd(row, col).Text = "" Then
-                    DTAdd(row, col, 5) = 0
-                ElseIf TBAdd(row, col).Text.Length >= 2 Then
-                    DTAdd(row, col, 5) = 0
+                If TBAdd(x, y).Text = "" Then
+                    DTAdd(x, y, 5) = 0
+                ElseIf TBAdd(x, y).Text.Length >= 2 Then
+                    DTAdd(x, y, 5) = 0
                 Else
-                    DTAdd(row, col, 5) = Val(TBAdd(row, col).Text)
+                    DTAdd(x, y, 5) = Val(TBAdd(x, y).Text)
                 End If
             Next
         Next
 
-        For row = 1 To 9
-            For col = 1 To 9
+        For x = 1 To 9
+            For y = 1 To 9
                 ' Add-table values only fill blank question cells. A given cell always keeps its
                 ' QI value, whatever the add table holds.
-                If QI(row, col) = 0 And DTAdd(row, col, 5) > 0 Then
-                    QP(row, col) = DTAdd(row, col, 5)
+                If QI(x, y) = 0 And DTAdd(x, y, 5) > 0 Then
+                    QP(x, y) = DTAdd(x, y, 5)
                 Else
-                    QP(row, col) = QI(row, col)
+                    QP(x, y) = QI(x, y)
                 End If
             Next
         Next
 
         dupAddFlag = 0
-        dupAddRow1 = 0
-        dupAddCol1 = 0
-        dupAddRow2 = 0
-        dupAddCol2 = 0
-        For row = 1 To 9
-            For col = 1 To 9
-                rowStart = 1 + 3 * Int((row - 1) / 3)
-                rowEnd = 3 + 3 * Int((row - 1) / 3)
-                colStart = 1 + 3 * Int((col - 1) / 3)
-                colEnd = 3 + 3 * Int((col - 1) / 3)
-                For scanRow = 1 To 9
-                    For scanCol = 1 To 9
-                        ' The column scan skips rows inside this cell's box and the row scan skips
-                        ' columns inside it. The box scan below covers those cells, so each peer
-                        ' is compared once.
-                        If scanRow < rowStart Or scanRow > rowEnd Then
+        dupAddX1 = 0
+        dupAddY1 = 0
+        dupAddX2 = 0
+        dupAddY2 = 0
+        For x = 1 To 9
+            For y = 1 To 9
+                xStart = 1 + 3 * Int((x - 1) / 3)
+                xEnd = 3 + 3 * Int((x - 1) / 3)
+                yStart = 1 + 3 * Int((y - 1) / 3)
+                yEnd = 3 + 3 * Int((y - 1) / 3)
+                For scanX = 1 To 9
+                    For scanY = 1 To 9
+                        ' The row scan skips x inside this cell's box and the column scan skips
+                        ' y inside it. The box scan below covers those cells, so each peer is
+                        ' compared once.
+                        If scanX < xStart Or scanX > xEnd Then
                             ' Values above 9 are left out of every duplicate test.
-                            If Not (scanRow = row) And scanCol = col And QP(scanRow, scanCol) = QP(row, col) And Not (QP(row, col) = 0) And Not (QP(scanRow, scanCol) = 0) And QP(scanRow, scanCol) <= 9 And QP(row, col) <= 9 Then
+                            If Not (scanX = x) And scanY = y And QP(scanX, scanY) = QP(x, y) And Not (QP(x, y) = 0) And Not (QP(scanX, scanY) = 0) And QP(scanX, scanY) <= 9 And QP(x, y) <= 9 Then
                                 dupAddFlag = 1
-                                dupAddRow1 = row
-                                dupAddCol1 = col
-                                dupAddRow2 = scanRow
-                                dupAddCol2 = scanCol
+                                dupAddX1 = x
+                                dupAddY1 = y
+                                dupAddX2 = scanX
+                                dupAddY2 = scanY
                             End If
                         End If
-                        If scanCol < colStart Or scanCol > colEnd Then
-                            If scanRow = row And Not (scanCol = col) And QP(scanRow, scanCol) = QP(row, col) And Not (QP(row, col) = 0) And Not (QP(scanRow, scanCol) = 0) And QP(scanRow, scanCol) <= 9 And QP(row, col) <= 9 Then
+                        If scanY < yStart Or scanY > yEnd Then
+                            If scanX = x And Not (scanY = y) And QP(scanX, scanY) = QP(x, y) And Not (QP(x, y) = 0) And Not (QP(scanX, scanY) = 0) And QP(scanX, scanY) <= 9 And QP(x, y) <= 9 Then
                                 dupAddFlag = 1
-                                dupAddRow1 = row
-                                dupAddCol1 = col
-                                dupAddRow2 = scanRow
-                                dupAddCol2 = scanCol
+                                dupAddX1 = x
+                                dupAddY1 = y
+                                dupAddX2 = scanX
+                                dupAddY2 = scanY
                             End If
                         End If
-                        If scanRow = row And scanCol = col Then
+                        If scanX = x And scanY = y Then
                         Else
-                            If scanRow >= rowStart And scanRow <= rowEnd And scanCol >= colStart And scanCol <= colEnd And QP(scanRow, scanCol) = QP(row, col) And Not (QP(row, col) = 0) And Not (QP(scanRow, scanCol) = 0) And QP(scanRow, scanCol) <= 9 And QP(row, col) <= 9 Then
+                            If scanX >= xStart And scanX <= xEnd And scanY >= yStart And scanY <= yEnd And QP(scanX, scanY) = QP(x, y) And Not (QP(x, y) = 0) And Not (QP(scanX, scanY) = 0) And QP(scanX, scanY) <= 9 And QP(x, y) <= 9 Then
                                 dupAddFlag = 1
-                                dupAddRow1 = row
-                                dupAddCol1 = col
-                                dupAddRow2 = scanRow
-                                dupAddCol2 = scanCol
+                                dupAddX1 = x
+                                dupAddY1 = y
+                                dupAddX2 = scanX
+                                dupAddY2 = scanY
                             End If
                         End If
                     Next
@@ -157,11 +157,11 @@ Partial Public Class Form1
         Next
 
         filledCount = 0
-        For qRow = 1 To 9
-            For qCol = 1 To 9
+        For qX = 1 To 9
+            For qY = 1 To 9
                 ' Only the question table is counted. Add-table values never make the puzzle
                 ' complete.
-                If QI(qRow, qCol) > 0 Then filledCount = filledCount + 1
+                If QI(qX, qY) > 0 Then filledCount = filledCount + 1
             Next
         Next
 
@@ -177,32 +177,32 @@ Partial Public Class Form1
         End If
         If language = "E" And dupQIFlag = 1 Then
             With Label15
-                .Text = "Value of horizontal " & dupQIRow1 & " vertical " & dupQICol1 & " Cell is equal to horizontal " & dupQIRow2 & " vertical " & dupQICol2 & "at Q&A Table"
+                .Text = "Value of horizontal " & dupQIX1 & " vertical " & dupQIY1 & " Cell is equal to horizontal " & dupQIX2 & " vertical " & dupQIY2 & "at Q&A Table"
             End With
         End If
         If language = "J" And dupQIFlag = 1 Then
             With Label15
-                .Text = "Q&Aテーブルで、横" & dupQIRow1 & " 縦" & dupQICol1 & " のセルと 横" & dupQIRow2 & " 縦" & dupQICol2 & " のセルの値が重複しています"
+                .Text = "Q&Aテーブルで、横" & dupQIX1 & " 縦" & dupQIY1 & " のセルと 横" & dupQIX2 & " 縦" & dupQIY2 & " のセルの値が重複しています"
             End With
         End If
         If language = "E" And dupAddFlag = 1 Then
             With Label16
-                .Text = "Value of horizontal " & dupAddRow1 & " vertical " & dupAddCol1 & " Cell is equal to horizontal " & dupAddRow2 & " vertical " & dupAddCol2 & "at Add Table"
+                .Text = "Value of horizontal " & dupAddX1 & " vertical " & dupAddY1 & " Cell is equal to horizontal " & dupAddX2 & " vertical " & dupAddY2 & "at Add Table"
             End With
         End If
         If language = "J" And dupAddFlag = 1 Then
             With Label16
-                .Text = "Addテーブルのデータを追加すると、横" & dupAddRow1 & " 縦" & dupAddCol1 & " のセルと 横" & dupAddRow2 & " 縦" & dupAddCol2 & " のセルの値が重複します"
+                .Text = "Addテーブルのデータを追加すると、横" & dupAddX1 & " 縦" & dupAddY1 & " のセルと 横" & dupAddX2 & " 縦" & dupAddY2 & " のセルの値が重複します"
             End With
         End If
         If language = "E" And noValueFlag = 1 Then
             With Label17
-                .Text = "Value of horizontal " & noValueRow & " vertical " & noValueCol & " Cell is unable to Take Value"
+                .Text = "Value of horizontal " & noValueX & " vertical " & noValueY & " Cell is unable to Take Value"
             End With
         End If
         If language = "J" And noValueFlag = 1 Then
             With Label17
-                .Text = "Analyze Tableテーブルで、横" & noValueRow & " 縦" & noValueCol & " のセルの取り得る値がありません"
+                .Text = "Analyze Tableテーブルで、横" & noValueX & " 縦" & noValueY & " のセルの取り得る値がありません"
             End With
         End If
         If dupQIFlag = 0 And dupAddFlag = 0 And noValueFlag = 0 And filledCount = 81 And language = "E" Then Label9.Text = "Congratulations! completed"
@@ -216,109 +216,109 @@ Partial Public Class Form1
     End Sub
 
     Public Sub TBAnstoQI()
-        Dim row, col As Integer
-        For row = 1 To 9
-            For col = 1 To 9
+        Dim x, y As Integer
+        For x = 1 To 9
+            For y = 1 To 9
                 ' Loading a new question drops all pending add-table values.
-                DTAdd(row, col, 5) = 0
-                If TBAns(row, col).Text = "" Then
-                    QI(row, col) = 0
+                DTAdd(x, y, 5) = 0
+                If TBAns(x, y).Text = "" Then
+                    QI(x, y) = 0
                 Else
                     ' Val reads leading digits, so "12" is stored as 12. The duplicate checks
                     ' ignore any value above 9.
-                    QI(row, col) = Val(TBAns(row, col).Text)
+                    QI(x, y) = Val(TBAns(x, y).Text)
                 End If
             Next
         Next
     End Sub
 
     Public Sub DTAnatoDTAdd()
-        Dim rowEnd, rowStart, colEnd, colStart As Integer
-        Dim row, col, num, count, foundNum, scanRow, scanCol, idx, method As Integer
+        Dim xEnd, xStart, yEnd, yStart As Integer
+        Dim x, y, num, count, foundNum, scanX, scanY, idx, method As Integer
 
-        For row = 1 To 9
-            For col = 1 To 9
-                rowStart = 1 + 3 * Int((row - 1) / 3)
-                rowEnd = 3 + 3 * Int((row - 1) / 3)
-                colStart = 1 + 3 * Int((col - 1) / 3)
-                colEnd = 3 + 3 * Int((col - 1) / 3)
-                ' Slot 1 is a lone candidate, slots 2 to 4 are hidden singles in the column, row
+        For x = 1 To 9
+            For y = 1 To 9
+                xStart = 1 + 3 * Int((x - 1) / 3)
+                xEnd = 3 + 3 * Int((x - 1) / 3)
+                yStart = 1 + 3 * Int((y - 1) / 3)
+                yEnd = 3 + 3 * Int((y - 1) / 3)
+                ' Slot 1 is a lone candidate, slots 2 to 4 are hidden singles in the row, column
                 ' and box, and slot 5 is the merged suggestion.
                 For idx = 1 To 5
-                    DTAdd(row, col, idx) = 0
+                    DTAdd(x, y, idx) = 0
                 Next
 
                 count = 0
                 foundNum = 0
                 For num = 1 To 9
-                    ' DTAna(row, col, num) = 0 means num is still possible in that cell.
-                    If DTAna(row, col, num) = 0 Then
+                    ' DTAna(x, y, num) = 0 means num is still possible in that cell.
+                    If DTAna(x, y, num) = 0 Then
                         count = count + 1
                         foundNum = num
                     End If
                 Next
                 ' Slot 1 is not gated on a blank question cell, unlike slots 2 to 4.
                 If count = 1 Then
-                    DTAdd(row, col, 1) = foundNum
+                    DTAdd(x, y, 1) = foundNum
                 Else
-                    DTAdd(row, col, 1) = 0
+                    DTAdd(x, y, 1) = 0
                 End If
 
                 foundNum = 0
                 For num = 1 To 9
                     count = 0
-                    For scanRow = 1 To 9
+                    For scanX = 1 To 9
                         ' The count includes this cell itself. A count of 1 means no other cell in
-                        ' the column can take num.
-                        If DTAna(row, col, num) = 0 And DTAna(scanRow, col, num) = 0 Then count = count + 1
+                        ' the row can take num.
+                        If DTAna(x, y, num) = 0 And DTAna(scanX, y, num) = 0 Then count = count + 1
                     Next
                     ' If several digits qualify, the highest one is kept.
                     If count = 1 Then foundNum = num
                 Next
-                If Not (QI(row, col) = 0) Then
-                    DTAdd(row, col, 2) = 0
+                If Not (QI(x, y) = 0) Then
+                    DTAdd(x, y, 2) = 0
                 Else
-                    DTAdd(row, col, 2) = foundNum
+                    DTAdd(x, y, 2) = foundNum
                 End If
 
                 foundNum = 0
                 For num = 1 To 9
                     count = 0
-                    For scanCol = 1 To 9
-                        If DTAna(row, col, num) = 0 And DTAna(row, scanCol, num) = 0 Then count = count + 1
+                    For scanY = 1 To 9
+                        If DTAna(x, y, num) = 0 And DTAna(x, scanY, num) = 0 Then count = count + 1
                     Next
                     If count = 1 Then foundNum = num
                 Next
-                If Not (QI(row, col) = 0) Then
-                    DTAdd(row, col, 3) = 0
+                If Not (QI(x, y) = 0) Then
+                    DTAdd(x, y, 3) = 0
                 Else
-                    DTAdd(row, col, 3) = foundNum
+                    DTAdd(x, y, 3) = foundNum
                 End If
 
                 foundNum = 0
                 For num = 1 To 9
                     count = 0
-                    For scanRow = rowStart To rowEnd
-                        For scanCol = colStart To colEnd
-                            If DTAna(row, col, num) = 0 And DTAna(scanRow, scanCol, num) = 0 Then count = count + 1
+                    For scanX = xStart To xEnd
+                        For scanY = yStart To yEnd
+                            If DTAna(x, y, num) = 0 And DTAna(scanX, scanY, num) = 0 Then count = count + 1
                         Next
                     Next
                     If count = 1 Then foundNum = num
                 Next
-                If Not (QI(row, col) = 0) Then
-                    DTAdd(row, col, 4) = 0
+                If Not (QI(x, y) = 0) Then
+                    DTAdd(x, y, 4) = 0
                 Else
-                    DTAdd(row, col, 4) = foundNum
+                    DTAdd(x, y, 4) = foundNum
                 End If
             Next
         Next
 
-        For row = 1 To 9
-            For col = 1 To 9
+        For x = 1 To 9
+            For y = 1 To 9
                 For method = 1 To 4
-                    ' Later methods overwrite earlier ones, so box beats row, row beats column,
-                    ' and column beats lone candidate.
-                    If DTAdd(row, col, method) > 0 Then DTAdd(row, col, 5) = DTAdd(row, col, method)
+                    ' Later methods overwrite earlier ones, so box beats column, column beats row,
+                    ' and row beats lone candidate.
+                    If DTAdd(x, y, method) > 0 Then DTAdd(x, y, 5) = DTAdd(x, y, method)
                 Next
             Next
         Next
@@ -329,14 +329,14 @@ Partial Public Class Form1
         Label15.Text = ""
         Label16.Text = ""
         Label17.Text = ""
-        Dim row, col As Integer
-        For row = 1 To 9
-            For col = 1 To 9
+        Dim x, y As Integer
+        For x = 1 To 9
+            For y = 1 To 9
                 ' 0 means no suggestion and shows as an empty box.
-                If DTAdd(row, col, 5) = 0 Then
-                    TBAdd(row, col).Text = ""
+                If DTAdd(x, y, 5) = 0 Then
+                    TBAdd(x, y).Text = ""
                 Else
-                    TBAdd(row, col).Text = CStr(DTAdd(row, col, 5))
+                    TBAdd(x, y).Text = CStr(DTAdd(x, y, 5))
                 End If
             Next
         Next

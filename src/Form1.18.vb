@@ -3,27 +3,27 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Runs when a grid cell loses focus. The sender must be a TextBox, because TryCast yields
-    ''' Nothing otherwise and reading tmp.Text then throws. The cell's indices are the single
+    ''' Nothing otherwise and reading tb.Text then throws. The cell's indices are the single
     ''' characters at positions 6 and 8 of its Name. So the name needs at least nine characters, and
     ''' each index can only be one digit.
     ''' </summary>
     Private Sub TBAns_Leave(ByVal sender As Object, ByVal e As EventArgs)
-        Dim tmp As TextBox = TryCast(sender, TextBox)
-        TextS = tmp.Text
+        Dim tb As TextBox = TryCast(sender, TextBox)
+        TextS = tb.Text
         ' The typed text is replaced by whatever CellLimit returns before anything is stored, so
         ' QI never receives the raw input.
-        tmp.Text = CellLimit(TextS)
+        tb.Text = CellLimit(TextS)
         ' An empty cell is recorded as 0, which overwrites any digit stored there before.
-        If tmp.Text = "" Then
-            QI(Val(tmp.Name(6)), Val(tmp.Name(8))) = 0
+        If tb.Text = "" Then
+            QI(Val(tb.Name(6)), Val(tb.Name(8))) = 0
         Else
             ' Val reads the leading number of the limited text. Text that does not start with a
             ' digit gives 0, the same as an empty cell.
-            QI(Val(tmp.Name(6)), Val(tmp.Name(8))) = Val(tmp.Text)
+            QI(Val(tb.Name(6)), Val(tb.Name(8))) = Val(tb.Text)
         End If
         ' Copies the limited text into the TBAns box at the same indices. That keeps the box in
         ' step with QI even when it is not the sender.
-        TBAns(Val(tmp.Name(6)), Val(tmp.Name(8))).Text = tmp.Text
+        TBAns(Val(tb.Name(6)), Val(tb.Name(8))).Text = tb.Text
         ' QI is written before these three refresh calls so they all run after the edited value is
         ' in place. Moving them above the assignment would refresh with the old digit still
         ' stored.
@@ -32,41 +32,41 @@ Partial Public Class Form1
         Shiji()
         ' At most one of these nine tests matches. If the character at position 6 is not 1 to 9,
         ' Val gives 0 and no Tate routine runs.
-        If Val(tmp.Name(6)) = 1 Then Tate1W()
-        If Val(tmp.Name(6)) = 2 Then Tate2W()
-        If Val(tmp.Name(6)) = 3 Then Tate3W()
-        If Val(tmp.Name(6)) = 4 Then Tate4W()
-        If Val(tmp.Name(6)) = 5 Then Tate5W()
-        If Val(tmp.Name(6)) = 6 Then Tate6W()
-        If Val(tmp.Name(6)) = 7 Then Tate7W()
-        If Val(tmp.Name(6)) = 8 Then Tate8W()
-        If Val(tmp.Name(6)) = 9 Then Tate9W()
+        If Val(tb.Name(6)) = 1 Then Tate1W()
+        If Val(tb.Name(6)) = 2 Then Tate2W()
+        If Val(tb.Name(6)) = 3 Then Tate3W()
+        If Val(tb.Name(6)) = 4 Then Tate4W()
+        If Val(tb.Name(6)) = 5 Then Tate5W()
+        If Val(tb.Name(6)) = 6 Then Tate6W()
+        If Val(tb.Name(6)) = 7 Then Tate7W()
+        If Val(tb.Name(6)) = 8 Then Tate8W()
+        If Val(tb.Name(6)) = 9 Then Tate9W()
 
         ' The same holds for position 8. The matching Yoko routine whitens all nine cells that
         ' share the edited cell's second index.
-        If Val(tmp.Name(8)) = 1 Then Yoko1W()
-        If Val(tmp.Name(8)) = 2 Then Yoko2W()
-        If Val(tmp.Name(8)) = 3 Then Yoko3W()
-        If Val(tmp.Name(8)) = 4 Then Yoko4W()
-        If Val(tmp.Name(8)) = 5 Then Yoko5W()
-        If Val(tmp.Name(8)) = 6 Then Yoko6W()
-        If Val(tmp.Name(8)) = 7 Then Yoko7W()
-        If Val(tmp.Name(8)) = 8 Then Yoko8W()
-        If Val(tmp.Name(8)) = 9 Then Yoko9W()
+        If Val(tb.Name(8)) = 1 Then Yoko1W()
+        If Val(tb.Name(8)) = 2 Then Yoko2W()
+        If Val(tb.Name(8)) = 3 Then Yoko3W()
+        If Val(tb.Name(8)) = 4 Then Yoko4W()
+        If Val(tb.Name(8)) = 5 Then Yoko5W()
+        If Val(tb.Name(8)) = 6 Then Yoko6W()
+        If Val(tb.Name(8)) = 7 Then Yoko7W()
+        If Val(tb.Name(8)) = 8 Then Yoko8W()
+        If Val(tb.Name(8)) = 9 Then Yoko9W()
 
         ' The box number follows from both indices: ((second - 1) \ 3) * 3 + (first - 1) \ 3 + 1.
         ' For first 5 and second 8 that is 2 * 3 + 1 + 1 = 8, so Box8W runs. The ranges do not
         ' overlap, so only one box routine runs per edit, and none if either index is outside 1 to
         ' 9.
-        If (Val(tmp.Name(6)) >= 1 And Val(tmp.Name(6)) <= 3) And (Val(tmp.Name(8)) >= 1 And Val(tmp.Name(8)) <= 3) Then Box1W()
-        If (Val(tmp.Name(6)) >= 4 And Val(tmp.Name(6)) <= 6) And (Val(tmp.Name(8)) >= 1 And Val(tmp.Name(8)) <= 3) Then Box2W()
-        If (Val(tmp.Name(6)) >= 7 And Val(tmp.Name(6)) <= 9) And (Val(tmp.Name(8)) >= 1 And Val(tmp.Name(8)) <= 3) Then Box3W()
-        If (Val(tmp.Name(6)) >= 1 And Val(tmp.Name(6)) <= 3) And (Val(tmp.Name(8)) >= 4 And Val(tmp.Name(8)) <= 6) Then Box4W()
-        If (Val(tmp.Name(6)) >= 4 And Val(tmp.Name(6)) <= 6) And (Val(tmp.Name(8)) >= 4 And Val(tmp.Name(8)) <= 6) Then Box5W()
-        If (Val(tmp.Name(6)) >= 7 And Val(tmp.Name(6)) <= 9) And (Val(tmp.Name(8)) >= 4 And Val(tmp.Name(8)) <= 6) Then Box6W()
-        If (Val(tmp.Name(6)) >= 1 And Val(tmp.Name(6)) <= 3) And (Val(tmp.Name(8)) >= 7 And Val(tmp.Name(8)) <= 9) Then Box7W()
-        If (Val(tmp.Name(6)) >= 4 And Val(tmp.Name(6)) <= 6) And (Val(tmp.Name(8)) >= 7 And Val(tmp.Name(8)) <= 9) Then Box8W()
-        If (Val(tmp.Name(6)) >= 7 And Val(tmp.Name(6)) <= 9) And (Val(tmp.Name(8)) >= 7 And Val(tmp.Name(8)) <= 9) Then Box9W()
+        If (Val(tb.Name(6)) >= 1 And Val(tb.Name(6)) <= 3) And (Val(tb.Name(8)) >= 1 And Val(tb.Name(8)) <= 3) Then Box1W()
+        If (Val(tb.Name(6)) >= 4 And Val(tb.Name(6)) <= 6) And (Val(tb.Name(8)) >= 1 And Val(tb.Name(8)) <= 3) Then Box2W()
+        If (Val(tb.Name(6)) >= 7 And Val(tb.Name(6)) <= 9) And (Val(tb.Name(8)) >= 1 And Val(tb.Name(8)) <= 3) Then Box3W()
+        If (Val(tb.Name(6)) >= 1 And Val(tb.Name(6)) <= 3) And (Val(tb.Name(8)) >= 4 And Val(tb.Name(8)) <= 6) Then Box4W()
+        If (Val(tb.Name(6)) >= 4 And Val(tb.Name(6)) <= 6) And (Val(tb.Name(8)) >= 4 And Val(tb.Name(8)) <= 6) Then Box5W()
+        If (Val(tb.Name(6)) >= 7 And Val(tb.Name(6)) <= 9) And (Val(tb.Name(8)) >= 4 And Val(tb.Name(8)) <= 6) Then Box6W()
+        If (Val(tb.Name(6)) >= 1 And Val(tb.Name(6)) <= 3) And (Val(tb.Name(8)) >= 7 And Val(tb.Name(8)) <= 9) Then Box7W()
+        If (Val(tb.Name(6)) >= 4 And Val(tb.Name(6)) <= 6) And (Val(tb.Name(8)) >= 7 And Val(tb.Name(8)) <= 9) Then Box8W()
+        If (Val(tb.Name(6)) >= 7 And Val(tb.Name(6)) <= 9) And (Val(tb.Name(8)) >= 7 And Val(tb.Name(8)) <= 9) Then Box9W()
 
 
     End Sub
