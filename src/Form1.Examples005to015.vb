@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits Form
 
-#Region "QuesxExample"
+#Region "QuesExample"
 
 #Region "QuesExample005"
 
